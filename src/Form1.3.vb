@@ -9,9 +9,21 @@ Partial Public Class Form1
     ''' Runs only when the save dialog returns OK. Cancelling writes nothing and leaves objCommands
     ''' as it was.
     ''' </summary>
-    Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' A new cls_commands is built on every save, so no value from an earlier save carries
+            ReadCommands()
+            ' The file is opened only here, after every field has been read. If any CInt or CDbl
+            ' in ReadCommands throws, no file is created and an existing file is left untouched.
+            WriteToXmlFile(objCommands, SaveFileDialog1.FileName)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Reads every field of the form into objCommands. Save writes the result to a file and
+    ''' DoSettings turns it into the server config.
+    ''' </summary>
+    Private Sub ReadCommands()
+            ' A new cls_commands is built on every read, so no value from an earlier save carries
             ' into this file.
             objCommands = New cls_commands
             'Server settings
@@ -194,11 +206,6 @@ Partial Public Class Form1
             objCommands.ShowName = CheckCheckboxen(checkShowName)
             objCommands.Instagib = CheckCheckboxen(checkInstagib)
             objCommands.Laserjumps2 = CheckCheckboxen(checkLaserjumps2)
-
-            ' The file is opened only here, after every field has been read. If any CInt or CDbl
-            ' above throws, no file is created and an existing file is left untouched.
-            WriteToXmlFile(objCommands, SaveFileDialog1.FileName)
-        End If
     End Sub
     'Write commands Object to XML
     Public Sub WriteToXmlFile(ByVal pv_objObject As Object, ByVal pv_strFilePath As String)

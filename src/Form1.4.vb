@@ -9,7 +9,7 @@ Partial Public Class Form1
     ''' Loads a saved settings file into every field. The mode is switched first, and the loaded
     ''' values are written afterwards so they win over the defaults that switching applies.
     ''' </summary>
-    Private Sub cmdOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOpen.Click
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             ' A fresh instance is needed because LoadFromXmlFile reads only its runtime type and
             ' then replaces objCommands with the deserialized object.
@@ -323,7 +323,7 @@ Partial Public Class Form1
         resetTuning()
     End Sub
 
-    Private Sub cmdNormalServer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdNormalServer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNormalServer.Click
         ' The order matters: buttons and resets first, then the tab pages, then the game type
         ' list. Setting Text last applies the game type rules to the new list.
         KlickSrvBtn("normal")
@@ -336,7 +336,7 @@ Partial Public Class Form1
         txtGametype.Text = "dm"
     End Sub
 
-    Private Sub cmdInstagibServer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdInstagibServer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdInstagibServer.Click
         KlickSrvBtn("instagib")
         RemoveAllTabPages()
         ' The mode page is added before tuning, so tuning appears after it.
@@ -349,7 +349,7 @@ Partial Public Class Form1
         txtGametype.Text = "idm"
     End Sub
 
-    Private Sub cmdRaceServer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdRaceServer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRaceServer.Click
         KlickSrvBtn("race")
         RemoveAllTabPages()
         tabOne.Controls.Add(tabpageRace)
@@ -359,7 +359,7 @@ Partial Public Class Form1
         txtGametype.Text = "race"
     End Sub
 
-    Private Sub cmdTeemoServer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdTeemoServer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTeeMoServer.Click
         KlickSrvBtn("teemo")
         RemoveAllTabPages()
         tabOne.Controls.Add(tabpageTeemo)
@@ -369,7 +369,7 @@ Partial Public Class Form1
         txtGametype.Text = "teemo"
     End Sub
 
-    Private Sub cmdDummyDragServer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdDummyDragServer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDummyDragServer.Click
         KlickSrvBtn("dummy drag")
         RemoveAllTabPages()
         tabOne.Controls.Add(tabpageDummyDrag)
@@ -379,7 +379,7 @@ Partial Public Class Form1
         txtGametype.Text = "drag"
     End Sub
 
-    Private Sub cmdZombieServer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdZombieServer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZombieServer.Click
         KlickSrvBtn("zombie")
         RemoveAllTabPages()
         tabOne.Controls.Add(tabpageZombie)
@@ -389,7 +389,7 @@ Partial Public Class Form1
         txtGametype.Text = "zomb"
     End Sub
 
-    Private Sub cmdCatchingServer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdCatchingServer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCatchingServer.Click
         KlickSrvBtn("catching")
         RemoveAllTabPages()
         tabOne.Controls.Add(tabpageCatching)
@@ -405,7 +405,7 @@ Partial Public Class Form1
     ''' Restores defaults for all modes. resetNormal also selects normal mode and rebuilds its pages
     ''' and game types.
     ''' </summary>
-    Private Sub cmdNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNew.Click
         resetNormal()
         resetInstagib()
         resetRace()
@@ -467,41 +467,44 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub resetTuning()
-        ' Defaults are written with a comma as the decimal separator.
-        txtGroundControlSpeed.Text = "10,00"
-        txtGroundControlAccel.Text = "2,00"
-        txtGroundFriction.Text = "0,50"
-        txtGroundJumpImpulse.Text = "13,20"
-        txtAirControlSpeed.Text = "5,00"
-        txtAirControlAccel.Text = "1,50"
-        txtAirFriction.Text = "0,95"
-        txtAirJumpImpulse.Text = "12,0"
-        txtVelrampStart.Text = "550,00"
-        txtVelrampRange.Text = "2000,00"
-        txtVelrampCurvature.Text = "1,40"
-        txtHookLength.Text = "380,00"
-        txtHookFireSpeed.Text = "80,00"
-        txtHookDragAccel.Text = "3,00"
-        txtHookDragSpeed.Text = "15,00"
-        txtGravity.Text = "0,50"
-        checkPlayerHooking.Checked = True
-        checkPlayerCollision.Checked = True
-        txtGunCurvature.Text = "1,25"
-        txtGunSpeed.Text = "2200,00"
-        txtGunLifetime.Text = "2,00"
-        txtShotgunCurvature.Text = "1,25"
-        txtShotgunSpeed.Text = "2750,00"
-        txtShotgunSpeedDiff.Text = "0,80"
-        txtShotgunLifetime.Text = "0,20"
-        txtGrenadeCurvature.Text = "7,00"
-        txtGrenadeSpeed.Text = "1000,0"
-        txtGrenadeLifetime.Text = "2,00"
-        txtLaserReach.Text = "800,00"
-        txtLaserBounceDelay.Text = "150,00"
-        txtLaserBounceNum.Text = "1,00"
-        txtLaserBouncCost.Text = "0,00"
-        txtLaserDamage.Text = "5,00"
+    Private Sub resetTuning(Optional ByVal button As Object = Nothing)
+        ' Defaults are set as numbers, so they come out right whatever the decimal separator. With
+        ' a button, only the value beside that button is reset.
+        TuningDefault(button, cmdGroundControlSpeed, txtGroundControlSpeed, 10.00D)
+        TuningDefault(button, cmdGroundControlAccel, txtGroundControlAccel, 2.00D)
+        TuningDefault(button, cmdGroundFriction, txtGroundFriction, 0.50D)
+        TuningDefault(button, cmdGroundJumpImpulse, txtGroundJumpImpulse, 13.20D)
+        TuningDefault(button, cmdAirControlSpeed, txtAirControlSpeed, 5.00D)
+        TuningDefault(button, cmdAirControlAccel, txtAirControlAccel, 1.50D)
+        TuningDefault(button, cmdAirFriction, txtAirFriction, 0.95D)
+        TuningDefault(button, cmdAirJumpImpulse, txtAirJumpImpulse, 12.0D)
+        TuningDefault(button, cmdVelrampStart, txtVelrampStart, 550.00D)
+        TuningDefault(button, cmdVelrampRange, txtVelrampRange, 2000.00D)
+        TuningDefault(button, cmdVelrampCurvature, txtVelrampCurvature, 1.40D)
+        TuningDefault(button, cmdHookLength, txtHookLength, 380.00D)
+        TuningDefault(button, cmdHookFireSpeed, txtHookFireSpeed, 80.00D)
+        TuningDefault(button, cmdHookDragAccel, txtHookDragAccel, 3.00D)
+        TuningDefault(button, cmdHookDragSpeed, txtHookDragSpeed, 15.00D)
+        TuningDefault(button, cmdGravity, txtGravity, 0.50D)
+        If button Is Nothing Then
+            checkPlayerHooking.Checked = True
+            checkPlayerCollision.Checked = True
+        End If
+        TuningDefault(button, cmdGunCurvature, txtGunCurvature, 1.25D)
+        TuningDefault(button, cmdGunSpeed, txtGunSpeed, 2200.00D)
+        TuningDefault(button, cmdGunLifetime, txtGunLifetime, 2.00D)
+        TuningDefault(button, cmdShotgunCurvature, txtShotgunCurvature, 1.25D)
+        TuningDefault(button, cmdShotgunSpeed, txtShotgunSpeed, 2750.00D)
+        TuningDefault(button, cmdShotgunSpeedDiff, txtShotgunSpeedDiff, 0.80D)
+        TuningDefault(button, cmdShotgunLifetime, txtShotgunLifetime, 0.20D)
+        TuningDefault(button, cmdGrenadeCurvature, txtGrenadeCurvature, 7.00D)
+        TuningDefault(button, cmdGrenadeSpeed, txtGrenadeSpeed, 1000.0D)
+        TuningDefault(button, cmdGrenadeLifetime, txtGrenadeLifetime, 2.00D)
+        TuningDefault(button, cmdLaserReach, txtLaserReach, 800.00D)
+        TuningDefault(button, cmdLaserBounceDelay, txtLaserBounceDelay, 150.00D)
+        TuningDefault(button, cmdLaserBounceNum, txtLaserBounceNum, 1.00D)
+        TuningDefault(button, cmdLaserBounceCost, txtLaserBouncCost, 0.00D)
+        TuningDefault(button, cmdLaserDamage, txtLaserDamage, 5.00D)
     End Sub
     Private Sub resetInstagib()
         checkBroadcastKills.Checked = False

@@ -49,16 +49,16 @@ Partial Public Class Form1
 
 #Region "Toolbar"
 
-    Private Sub cmdToolNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdToolNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdToolNew.Click
         ' Nothing is passed for sender and e, so the called handlers must not use them.
         cmdNew_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub cmdToolOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdToolOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdToolOpen.Click
         cmdOpen_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub cmdToolSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdToolSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdToolSave.Click
         cmdSave_Click(Nothing, Nothing)
     End Sub
 
@@ -67,7 +67,7 @@ Partial Public Class Form1
 #Region "Language"
 
 
-    Private Sub cmdEnglish_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdEnglish_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEnglish.Click
         Directory.CreateDirectory(appdata + "\Teeworlds\lang")
 
         ' The bundled resource is written out on every switch, so any edits to Eng.lng on disk are
@@ -322,7 +322,7 @@ exit_function:
     End Function
 
 
-    Private Sub DeutschToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DeutschToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDeutsch.Click
         ' Same steps as cmdEnglish_Click with the German resource and lang = "ger".
         Directory.CreateDirectory(appdata + "\Teeworlds\lang")
 
@@ -342,7 +342,7 @@ exit_function:
 
 #Region "About"
 
-    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         Form6.Show()
     End Sub
 
@@ -367,15 +367,15 @@ exit_function:
 
 #Region "Code"
 
-    Private Sub cmdCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCode.Click
         ' GetTempFileName creates a new empty .tmp file with a unique name, which is filled with
         ' the DoSettings output and opened in Notepad.
         Dim tempFile As String = Path.GetTempFileName
         Dim writer As New StreamWriter(tempFile)
         writer.Write(DoSettings)
+        writer.Close()
 
         Process.Start("notepad.exe", tempFile)
-        writer.Close()
     End Sub
 
 #End Region
@@ -469,9 +469,9 @@ exit_function:
 
 #Region "Checking if map exist"
     Private Sub txtMap_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMap.Leave
-        ' TeeworldsPath is joined without a separator, so it has to end with a backslash. An empty
+        ' TeeworldsPath is joined with a separator, as Form3 joins it. An empty
         ' box is checked as ".map", so leaving it empty shows the message unless that file exists.
-        If (Not IO.File.Exists(Settings.TeeworldsPath + "data\maps\" & txtMap.Text & ".map")) AndAlso (Not IO.File.Exists(appdata + "\Teeworlds\maps\" & txtMap.Text & ".map")) Then
+        If (Not IO.File.Exists(Settings.TeeworldsPath & "\data\maps\" & txtMap.Text & ".map")) AndAlso (Not IO.File.Exists(appdata + "\Teeworlds\maps\" & txtMap.Text & ".map")) Then
             MsgBox(txtMap.Text & ".map not exist!", MsgBoxStyle.Exclamation, "Error")
             txtMap.Text = ""
         End If
@@ -479,7 +479,7 @@ exit_function:
 #End Region
 
 #Region "Help"
-    Private Sub cmdHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHelp.Click
 
         ' The help file is extracted only when it is missing, so an existing copy is never
         ' replaced by the bundled one.

@@ -16,6 +16,8 @@ Public Class Form4
         ' because load errors are swallowed.
         Form5.LoadFromXmlFile(Settings, appdata & "\Teeworlds\TSC_Settings.xml")
 
+        ' refreshmaps may have filled the list already; without this each map would be listed twice.
+        listMap.Items.Clear()
         Form1.LoadFilesIntoComboBox(Settings.TeeworldsPath & "\data\maps", "*.map", listMap)
         Form1.LoadFilesIntoComboBox(appdata & "\Teeworlds\maps", "*.map", listMap)
 
