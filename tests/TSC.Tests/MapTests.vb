@@ -1,10 +1,4 @@
 Public Class MapTests
-    Private Shared Sub SetInstallFolder(ByVal main As TSC.Form1, ByVal folder As String)
-        main.cmdTeeworldsPath.PerformClick()
-        Forms.Form5.txtTeeworldsPath.Text = folder
-        Forms.Form5.cmdPathOK.PerformClick()
-    End Sub
-
     Private Shared Function Items(ByVal list As Object) As String()
         Dim names As New List(Of String)
         For Each item In list.Items
@@ -39,7 +33,7 @@ Public Class MapTests
     Public Sub MapCheckKeepsKnownMapsAndClearsOthers()
         Run(Sub()
                 Dim main As TSC.Form1 = Restart()
-                SetInstallFolder(main, Path.Combine(Stubs(), "teeworlds"))
+                SetInstallFolder(main)
                 main.tabOne.SelectedTab = main.TabPageNormal
                 main.txtMap.Focus()
                 main.txtMap.Text = "dm1"
@@ -62,7 +56,7 @@ Public Class MapTests
     Public Sub MapRotationTakesThePickedMaps()
         Run(Sub()
                 Dim main As TSC.Form1 = Restart()
-                SetInstallFolder(main, Path.Combine(Stubs(), "teeworlds"))
+                SetInstallFolder(main)
                 main.cmdOpenDialogMaprotation.PerformClick()
                 Pump()
                 Assert.False(main.Enabled)

@@ -3,9 +3,7 @@ Public Class RunTests
     Private Shared Function Log(ByVal main As TSC.Form1, ByVal start As Action) As String
         Dim file As String = Path.GetTempFileName()
         Environment.SetEnvironmentVariable("STUB_LOG", file)
-        main.cmdTeeworldsPath.PerformClick()
-        Forms.Form5.txtTeeworldsPath.Text = Path.Combine(Stubs(), "teeworlds")
-        Forms.Form5.cmdPathOK.PerformClick()
+        SetInstallFolder(main)
         start()
         Assert.True(WaitFor(Function() IO.File.ReadAllText(file).Length > 0), "no stand-in started")
         Pump(500)

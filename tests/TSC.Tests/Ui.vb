@@ -113,6 +113,13 @@ Friend Module Ui
         Return GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
     End Function
 
+    ''' <summary>Points Settings > Teeworlds Directory at the stand-in install folder.</summary>
+    Public Sub SetInstallFolder(ByVal main As TSC.Form1)
+        main.cmdTeeworldsPath.PerformClick()
+        Forms.Form5.txtTeeworldsPath.Text = Path.Combine(Stubs(), "teeworlds")
+        Forms.Form5.cmdPathOK.PerformClick()
+    End Sub
+
     ''' <summary>The program's per-user folder, as Form1 builds it.</summary>
     Public Function AppData() As String
         Return Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "Teeworlds")
