@@ -63,7 +63,7 @@ Partial Public Class Form1
             objCommands.ExPort = txtExternelPort.Text
             objCommands.BindAddres = txtBindAdress.Text
             'Server Info 
-            objCommands.Motd = Replace(EditServerInfo.txtServerInfo.Text, vbNewLine, "\n")
+            objCommands.Motd = Replace(Replace(EditServerInfo.txtServerInfo.Text, vbNewLine, "\n"), vbLf, "\n")
 
             'Maps
             objCommands.Map = txtMap.Text

@@ -203,7 +203,7 @@ Public Class ConfigurationTests
                 main.cmdShowServerInfo.PerformClick()
                 Assert.True(Forms.EditServerInfo.Visible)
                 Assert.False(main.Enabled)
-                Forms.EditServerInfo.txtServerInfo.Text = "Hello" & vbCrLf & "world"
+                Forms.EditServerInfo.txtServerInfo.Text = "Hello" & vbLf & "world"
                 Forms.EditServerInfo.cmdServerInfoEditOK.PerformClick()
                 Assert.True(main.Enabled)
                 Assert.False(Forms.EditServerInfo.Visible)
