@@ -14,7 +14,13 @@ Partial Public Class Form1
             ' A fresh instance is needed because LoadFromXmlFile reads only its runtime type and
             ' then replaces objCommands with the deserialized object.
             objCommands = New cls_commands
-            LoadFromXmlFile(objCommands, OpenFileDialog1.FileName)
+            ' A file that is no settings file is refused, and no field changes.
+            Try
+                LoadFromXmlFile(objCommands, OpenFileDialog1.FileName)
+            Catch ex As InvalidOperationException
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
+                Exit Sub
+            End Try
             ' Switching the mode resets the other modes' options and the tuning page, and sets a
             ' default game type. If ServerType matches none of these strings, the mode, tab pages
             ' and game type list stay as they were.
@@ -71,11 +77,11 @@ Partial Public Class Form1
             txtMap.Text = objCommands.Map
             txtMaprotation.Text = objCommands.Maprotation
             Dim s As Integer
+            addvoteForm.listVotes.Items.Clear()
             For s = 0 To objCommands.Votes.Length - 1
                 addvoteForm.listVotes.Items.Add(objCommands.Votes(s))
             Next
-            ' The label counts everything in the list after the loop, not only the votes just
-            ' loaded.
+            ' The list was emptied first, so the label counts the loaded votes.
             addvoteForm.Label1.Text = addvoteForm.listVotes.Items.Count & " Votes"
             txtGroundControlSpeed.Text = objCommands.GroundControlSpeed
             txtGroundControlAccel.Text = objCommands.GroundControlAccel
@@ -195,16 +201,18 @@ Partial Public Class Form1
 
         Dim l_objSerializer As New System.Xml.Serialization.XmlSerializer(pv_objObject.GetType())
         ' The file is opened read-only. A missing file throws here, and content that does not fit
-        ' the type throws in Deserialize.
+        ' the type throws in Deserialize, after which the file is closed all the same.
         Dim l_objFileStream As New System.IO.FileStream( _
             pv_strFilePath, _
             IO.FileMode.Open, _
             IO.FileAccess.Read)
 
-        pv_objObject = l_objSerializer.Deserialize( _
-            l_objFileStream)
-
-        l_objFileStream.Close()
+        Try
+            pv_objObject = l_objSerializer.Deserialize( _
+                l_objFileStream)
+        Finally
+            l_objFileStream.Close()
+        End Try
 
     End Sub
 

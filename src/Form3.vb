@@ -19,8 +19,11 @@ Public Class Form3
         ToolTip1.SetToolTip(cmdCopyToMyMaps, toolMapCopy)
     End Sub
     Private Sub cmdCopyToMyMaps_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCopyToMyMaps.Click
-        ' The list text gets .map appended, so entries are bare map names.
-        FileCopy(appdata & "\Teeworlds\downloadedmaps\" & listOtherMaps.Text & ".map", appdata & "\Teeworlds\maps\" & listOtherMaps.Text & ".map")
+        ' The list text gets .map appended, so entries are bare map names. With none chosen,
+        ' nothing is copied.
+        If listOtherMaps.Text <> Nothing Then
+            FileCopy(appdata & "\Teeworlds\downloadedmaps\" & listOtherMaps.Text & ".map", appdata & "\Teeworlds\maps\" & listOtherMaps.Text & ".map")
+        End If
         refreshmaps()
     End Sub
     Private Sub cmdMapRename_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMapRename.Click
@@ -71,11 +74,18 @@ Public Class Form3
     End Sub
     Private Sub cmdAcceptRename_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAcceptRename.Click
         ' Same precedence as delete: the user folder is tried first, otherwise the install folder.
-        If File.Exists(appdata & "\Teeworlds\maps\" & listMyMaps.Text & ".map") = True Then
-            Rename(appdata & "\Teeworlds\maps\" & listMyMaps.Text & ".map", appdata & "\Teeworlds\maps\" & txtRename.Text & ".map")
-        Else
-            Rename(Settings.TeeworldsPath & "\data\maps\" & listMyMaps.Text & ".map", Settings.TeeworldsPath & "\data\maps\" & txtRename.Text & ".map")
-        End If
+        ' An empty name, or one that the folder holds already, renames nothing and the box stays.
+        If txtRename.Text = Nothing Then Exit Sub
+        Try
+            If File.Exists(appdata & "\Teeworlds\maps\" & listMyMaps.Text & ".map") = True Then
+                Rename(appdata & "\Teeworlds\maps\" & listMyMaps.Text & ".map", appdata & "\Teeworlds\maps\" & txtRename.Text & ".map")
+            Else
+                Rename(Settings.TeeworldsPath & "\data\maps\" & listMyMaps.Text & ".map", Settings.TeeworldsPath & "\data\maps\" & txtRename.Text & ".map")
+            End If
+        Catch ex As IOException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
+            Exit Sub
+        End Try
         txtRename.Visible = False
         cmdAcceptRename.Visible = False
         refreshmaps()

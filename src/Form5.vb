@@ -39,15 +39,16 @@ Public Class Form5
     ''' </summary>
     Public Sub LoadFromXmlFile(ByRef pv_objObject As Object, ByVal pv_strFilePath As String)
 
+        Dim objFileStream As FileStream = Nothing
         Try
             Dim xmlSerializer As System.Xml.Serialization.XmlSerializer
-            Dim objFileStream As FileStream
 
             xmlSerializer = New System.Xml.Serialization.XmlSerializer(pv_objObject.GetType())
             objFileStream = New FileStream(pv_strFilePath, FileMode.Open, FileAccess.Read)
             pv_objObject = CType(xmlSerializer.Deserialize(objFileStream), Object)
-            objFileStream.Close()
         Catch ex As Exception
+        Finally
+            If objFileStream IsNot Nothing Then objFileStream.Close()
         End Try
 
     End Sub

@@ -136,6 +136,22 @@ Public Class ConfigurationTests
                 Assert.Equal("Welcome" & vbCrLf & "have fun", Forms.EditServerInfo.txtServerInfo.Text)
                 Assert.Equal({"one", "two"}, Forms.addvoteForm.listVotes.Items.Cast(Of String)().ToArray())
                 Assert.Equal("2 Votes", Forms.addvoteForm.Label1.Text)
+
+                ' Opening the file again replaces the votes instead of adding them twice.
+                AnswerFileDialog(main.OpenFileDialog1, file)
+                main.cmdOpen.PerformClick()
+                Assert.Equal({"one", "two"}, Forms.addvoteForm.listVotes.Items.Cast(Of String)().ToArray())
+                Assert.Equal("2 Votes", Forms.addvoteForm.Label1.Text)
+
+                ' A file that is no settings file is refused, closed, and changes no field.
+                IO.File.WriteAllText(file, "not a settings file")
+                Dim caption As String = Nothing
+                AnswerMessageBox(Sub(text) caption = text)
+                AnswerFileDialog(main.OpenFileDialog1, file)
+                main.cmdOpen.PerformClick()
+                Assert.Equal("Error", caption)
+                Assert.Equal("Tee server", main.txtServername.Text)
+                IO.File.WriteAllText(file, "")
             End Sub)
         IO.File.Delete(file)
     End Sub

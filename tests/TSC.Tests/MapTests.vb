@@ -12,6 +12,8 @@ Public Class MapTests
         Run(Sub()
                 Dim main As TSC.Form1 = Restart()
                 Dim install As String = Path.Combine(Stubs(), "teeworlds")
+                ' A settings file that doesn't load is written anew.
+                File.WriteAllText(Path.Combine(AppData(), "TSC_Settings.xml"), "broken")
                 main.cmdTeeworldsPath.PerformClick()
                 Assert.False(main.Enabled)
                 Assert.True(Forms.Form5.Visible)
@@ -80,6 +82,9 @@ Public Class MapTests
                 Pump()
                 Dim manager As TSC.Form3 = Forms.Form3
                 Assert.True(manager.Visible)
+                manager.listOtherMaps.SelectedIndex = -1
+                manager.cmdCopyToMyMaps.PerformClick()
+                Assert.False(File.Exists(Path.Combine(AppData(), "maps", ".map")))
                 manager.listOtherMaps.SelectedItem = "fresh"
                 manager.cmdCopyToMyMaps.PerformClick()
                 Assert.True(File.Exists(Path.Combine(AppData(), "maps", "fresh.map")))
@@ -88,6 +93,19 @@ Public Class MapTests
 
                 manager.listMyMaps.SelectedItem = "fresh"
                 manager.cmdMapRename.PerformClick()
+                Assert.True(manager.txtRename.Visible)
+                ' An empty name or one that is taken renames nothing, and the box stays open.
+                Dim other As String = Path.Combine(AppData(), "maps", "other.map")
+                File.WriteAllText(other, "")
+                Dim caption As String = Nothing
+                AnswerMessageBox(Sub(text) caption = text)
+                manager.txtRename.Text = "other"
+                manager.cmdAcceptRename.PerformClick()
+                Assert.Equal("Error", caption)
+                manager.txtRename.Text = ""
+                manager.cmdAcceptRename.PerformClick()
+                File.Delete(other)
+                Assert.True(File.Exists(Path.Combine(AppData(), "maps", "fresh.map")))
                 Assert.True(manager.txtRename.Visible)
                 manager.txtRename.Text = "renamed"
                 manager.cmdAcceptRename.PerformClick()
