@@ -1,6 +1,7 @@
 ' Stand-in for the Windows Scripting.FileSystemObject COM component, which this machine lacks.
-' ReadLine in Form1.5.vb creates it with CreateObject("Scripting.FileSystemObject"); only the
-' members it calls are here, and they read the file for real.
+' ReadLine in Form1.LanguageDialogsAndChecks.vb creates it with
+' CreateObject("Scripting.FileSystemObject"); only the members it calls are here, and they read
+' the file for real.
 Imports System.IO
 Imports System.Runtime.InteropServices
 
