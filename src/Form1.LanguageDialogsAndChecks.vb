@@ -322,7 +322,7 @@ exit_function:
     End Function
 
 
-    Private Sub DeutschToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDeutsch.Click
+    Private Sub cmdDeutsch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDeutsch.Click
         ' Same steps as cmdEnglish_Click with the German resource and lang = "ger".
         Directory.CreateDirectory(appdata + "\Teeworlds\lang")
 

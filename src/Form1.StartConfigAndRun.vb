@@ -23,7 +23,7 @@ Partial Public Class Form1
         LoadFromXmlFile(Settings, appdata + "\Teeworlds\TSC_Settings.xml")
 
         If Settings.Language = "ger" Then
-            DeutschToolStripMenuItem_Click(Nothing, Nothing)
+            cmdDeutsch_Click(Nothing, Nothing)
         Else
             cmdEnglish_Click(Nothing, Nothing)
         End If
