@@ -1,9 +1,3 @@
-Imports System.Data.SqlClient
-Imports System.Net.Sockets
-Imports System.Runtime.InteropServices.DllImportAttribute
-Imports System.Runtime.InteropServices
-Imports Microsoft.Win32
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

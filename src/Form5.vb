@@ -45,7 +45,7 @@ Public Class Form5
 
             xmlSerializer = New System.Xml.Serialization.XmlSerializer(pv_objObject.GetType())
             objFileStream = New FileStream(pv_strFilePath, FileMode.Open, FileAccess.Read)
-            pv_objObject = CType(xmlSerializer.Deserialize(objFileStream), Object)
+            pv_objObject = xmlSerializer.Deserialize(objFileStream)
         Catch ex As Exception
         Finally
             If objFileStream IsNot Nothing Then objFileStream.Close()
