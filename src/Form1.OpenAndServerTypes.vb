@@ -269,6 +269,7 @@ Partial Public Class Form1
     ''' removals share one Try, so a failure skips the pages after it.
     ''' </summary>
     Private Sub RemoveAllTabPages()
+        tabOne.SelectedTab = TabPageNormal
         Try
             tabOne.TabPages.Remove(tabPageTuning)
             tabOne.TabPages.Remove(tabPageInsta)

@@ -55,6 +55,17 @@ Public Class ConfigurationTests
                 main.txtServername.Text = "mine"
                 main.cmdToolNew.PerformClick()
                 Assert.Equal("", main.txtServername.Text)
+
+                ' The Race page in front, with focus in it, is removed by New.
+                main.cmdRaceServer.PerformClick()
+                main.tabOne.SelectedTab = main.tabpageRace
+                Pump()
+                main.checkTeleport.Focus()
+                main.checkTeleport.Checked = True
+                main.cmdNew.PerformClick()
+                Pump()
+                Assert.True(main.Visible)
+                Assert.Same(main.TabPageNormal, main.tabOne.SelectedTab)
             End Sub)
     End Sub
 
